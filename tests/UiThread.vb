@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -45,6 +46,32 @@ Module UiThread
             Thread.Sleep(5)
         End While
     End Sub
+
+    ''' <summary>Runs the steps and closes the message box they show; returns its text, Nothing when none shows.</summary>
+    Function MessageShownBy(ByVal steps As Action) As String
+        Dim message As String = Nothing
+        Dim closer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler closer.Tick, Sub()
+                                    For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToArray()
+                                        message = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                                        box.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        steps()
+        closer.Dispose()
+        Return message
+    End Function
+
+    ''' <summary>Calls a Protected or Private method of an object, as its own events would.</summary>
+    Sub CallInside(ByVal target As Object, ByVal method As String, ByVal ParamArray args() As Object)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
+    End Sub
+
+    ''' <summary>The one lock window of the given kind that is open.</summary>
+    Function OpenLock(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().Single()
+    End Function
 
     ''' <summary>
     ''' The program's main window as the program makes it: a new default instance of the form main, shown.
