@@ -32,6 +32,8 @@ Partial Public Class main
         Select Case ChosenLock
             Case LockKind.Basic
                 LockWith(New WindowGlassBasic)
+            Case LockKind.Professional
+                ProfessionalLockdown()
         End Select
     End Sub
 

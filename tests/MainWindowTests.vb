@@ -32,6 +32,7 @@ Public Class MainWindowTests
                          main.RibbonTabItem1.PerformClick()
                          main.Lockdown.PerformClick()
                          Assert.Empty(Application.OpenForms.OfType(Of WindowGlassBasic)())
+                         OpenLock(Of WindowGlassProfessional)().Close()
                          main.BasicLock.PerformClick()
                          main.Lockdown.PerformClick()
                          Assert.True(OpenLock(Of WindowGlassBasic)().Visible)
