@@ -34,6 +34,8 @@ Partial Public Class main
                 LockWith(New WindowGlassBasic)
             Case LockKind.Professional
                 ProfessionalLockdown()
+            Case LockKind.UsbKey
+                UsbKeyLockdown()
         End Select
     End Sub
 
