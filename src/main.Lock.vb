@@ -1,7 +1,7 @@
 Partial Public Class main
     Inherits System.Windows.Forms.Form
 
-    Friend Enum LockKind
+    Private Enum LockKind
         Basic
         Professional
         UsbKey
@@ -11,10 +11,10 @@ Partial Public Class main
     ''' The kind of lock that Lockdown and the tray's "Lock!" set: the lock tab clicked last, Basic at start as the
     ''' designer checks that tab. The Donate! tab leaves it as it is.
     ''' </summary>
-    Friend ChosenLock As LockKind = LockKind.Basic
+    Private ChosenLock As LockKind = LockKind.Basic
 
     ''' <summary>The glass window that locks the desktop now, or the last one, closed, when it is unlocked.</summary>
-    Friend LockWindow As Form
+    Private LockWindow As Form
 
     Private Sub BasicLock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BasicLock.Click
         ChosenLock = LockKind.Basic
@@ -43,7 +43,7 @@ Partial Public Class main
     ''' Hides the main window and shows the lock window, which is full screen and on top. Its Unlock shows the main
     ''' window again.
     ''' </summary>
-    Friend Sub LockWith(ByVal window As Form)
+    Private Sub LockWith(ByVal window As Form)
         Hide()
         LockWindow = window
         window.Show()
