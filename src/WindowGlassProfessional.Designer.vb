@@ -99,35 +99,35 @@ Partial Class WindowGlassProfessional
         Me.Password1.Location = New System.Drawing.Point(124, 78)
         Me.Password1.Name = "Password1"
         Me.Password1.Size = New System.Drawing.Size(25, 20)
-        Me.Password1.TabIndex = 2
+        Me.Password1.TabIndex = 3
         '
         'Password2
         '
         Me.Password2.Location = New System.Drawing.Point(156, 78)
         Me.Password2.Name = "Password2"
         Me.Password2.Size = New System.Drawing.Size(25, 20)
-        Me.Password2.TabIndex = 3
+        Me.Password2.TabIndex = 4
         '
         'Password3
         '
         Me.Password3.Location = New System.Drawing.Point(188, 78)
         Me.Password3.Name = "Password3"
         Me.Password3.Size = New System.Drawing.Size(25, 20)
-        Me.Password3.TabIndex = 4
+        Me.Password3.TabIndex = 5
         '
         'Password4
         '
         Me.Password4.Location = New System.Drawing.Point(220, 78)
         Me.Password4.Name = "Password4"
         Me.Password4.Size = New System.Drawing.Size(25, 20)
-        Me.Password4.TabIndex = 5
+        Me.Password4.TabIndex = 6
         '
         'Password5
         '
         Me.Password5.Location = New System.Drawing.Point(252, 78)
         Me.Password5.Name = "Password5"
         Me.Password5.Size = New System.Drawing.Size(25, 20)
-        Me.Password5.TabIndex = 6
+        Me.Password5.TabIndex = 7
         '
         'ButtonX1
         '
@@ -137,7 +137,7 @@ Partial Class WindowGlassProfessional
         Me.ButtonX1.Location = New System.Drawing.Point(148, 158)
         Me.ButtonX1.Name = "ButtonX1"
         Me.ButtonX1.Size = New System.Drawing.Size(75, 23)
-        Me.ButtonX1.TabIndex = 7
+        Me.ButtonX1.TabIndex = 8
         Me.ButtonX1.Text = "Unlock"
         '
         'WindowGlassProfessional
