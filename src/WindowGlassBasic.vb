@@ -29,6 +29,8 @@ Public Class WindowGlassBasic
             Else
                 MsgBox("Password 1 Didn't match", MsgBoxStyle.Exclamation)
             End If
+        Else
+            MsgBox("Password 1 Didn't match", MsgBoxStyle.Exclamation)
         End If
     End Sub
 

@@ -29,7 +29,7 @@ Public Class BasicLockTests
     End Sub
 
     <Fact>
-    Sub AWrongPasswordKeepsItLockedAndAWrongThirdOneSaysSo()
+    Sub AWrongPasswordKeepsItLockedAndSaysSo()
         UiThread.Run(Sub()
                          Dim main = StartMain()
                          Dim glass = LockWithPasswords(main)
@@ -39,7 +39,7 @@ Public Class BasicLockTests
                          Assert.Equal("Password 1 Didn't match", MessageShownBy(AddressOf glass.ButtonX1.PerformClick))
                          glass.BasicPasswordBox.Text = "pink"
                          glass.BasicPasswordBox3.Text = "blue"
-                         Assert.Null(MessageShownBy(AddressOf glass.ButtonX1.PerformClick))
+                         Assert.Equal("Password 1 Didn't match", MessageShownBy(AddressOf glass.ButtonX1.PerformClick))
                          Pump(50)
                          Assert.True(glass.Visible)
                          Assert.False(main.Visible)
