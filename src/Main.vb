@@ -45,11 +45,7 @@ Partial Public Class main
     Friend WithEvents EliteKey As System.Windows.Forms.RadioButton
     Friend WithEvents ProfessionalKey As System.Windows.Forms.RadioButton
     Friend WithEvents MegaKey As System.Windows.Forms.RadioButton
-    ''' <summary>
-    ''' This name is used as it stands, so any rename has to change every reference in every partial
-    ''' file.
-    ''' </summary>
-    Friend WithEvents G478GE8G7EH378EV9ERJBENHB As System.Windows.Forms.TextBox
+    Friend WithEvents KeyFileText As System.Windows.Forms.TextBox
     Friend WithEvents UsbLockSetter As System.Windows.Forms.Timer
     Friend WithEvents ButtonX1 As DevComponents.DotNetBar.ButtonX
     Friend WithEvents RibbonPanel2 As DevComponents.DotNetBar.RibbonPanel

@@ -11,7 +11,7 @@ Partial Class main
         Me.MainPanel = New DevComponents.DotNetBar.RibbonControl
         Me.RibbonPanel1 = New DevComponents.DotNetBar.RibbonPanel
         Me.ButtonX1 = New DevComponents.DotNetBar.ButtonX
-        Me.G478GE8G7EH378EV9ERJBENHB = New System.Windows.Forms.TextBox
+        Me.KeyFileText = New System.Windows.Forms.TextBox
         Me.GroupPanel4 = New DevComponents.DotNetBar.Controls.GroupPanel
         Me.ReflectionLabel5 = New DevComponents.DotNetBar.Controls.ReflectionLabel
         Me.Firstname = New System.Windows.Forms.TextBox
@@ -144,7 +144,7 @@ Partial Class main
         '
         Me.RibbonPanel1.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.Office2007
         Me.RibbonPanel1.Controls.Add(Me.ButtonX1)
-        Me.RibbonPanel1.Controls.Add(Me.G478GE8G7EH378EV9ERJBENHB)
+        Me.RibbonPanel1.Controls.Add(Me.KeyFileText)
         Me.RibbonPanel1.Controls.Add(Me.GroupPanel4)
         Me.RibbonPanel1.Controls.Add(Me.GroupPanel3)
         Me.RibbonPanel1.Controls.Add(Me.ReflectionLabel7)
@@ -169,15 +169,15 @@ Partial Class main
         Me.ButtonX1.TabIndex = 15
         Me.ButtonX1.Text = "Reload"
         '
-        'G478GE8G7EH378EV9ERJBENHB
+        'KeyFileText
         '
-        Me.G478GE8G7EH378EV9ERJBENHB.Location = New System.Drawing.Point(18, 9)
-        Me.G478GE8G7EH378EV9ERJBENHB.MaxLength = 999999999
-        Me.G478GE8G7EH378EV9ERJBENHB.Multiline = True
-        Me.G478GE8G7EH378EV9ERJBENHB.Name = "G478GE8G7EH378EV9ERJBENHB"
-        Me.G478GE8G7EH378EV9ERJBENHB.Size = New System.Drawing.Size(398, 16)
-        Me.G478GE8G7EH378EV9ERJBENHB.TabIndex = 14
-        Me.G478GE8G7EH378EV9ERJBENHB.Visible = False
+        Me.KeyFileText.Location = New System.Drawing.Point(18, 9)
+        Me.KeyFileText.MaxLength = 999999999
+        Me.KeyFileText.Multiline = True
+        Me.KeyFileText.Name = "KeyFileText"
+        Me.KeyFileText.Size = New System.Drawing.Size(398, 16)
+        Me.KeyFileText.TabIndex = 14
+        Me.KeyFileText.Visible = False
         '
         'GroupPanel4
         '

@@ -55,8 +55,8 @@ Partial Public Class main
             MsgBox("Please select the USB drive", MsgBoxStyle.Exclamation)
             Return
         End If
-        G478GE8G7EH378EV9ERJBENHB.Text = Firstname.Text & vbCrLf & Lastname.Text & vbCrLf & NewSecurityKey()
-        File.WriteAllText(KeyFile, G478GE8G7EH378EV9ERJBENHB.Text)
+        KeyFileText.Text = Firstname.Text & vbCrLf & Lastname.Text & vbCrLf & NewSecurityKey()
+        File.WriteAllText(KeyFile, KeyFileText.Text)
         UsbLockSetter.Start()
         Hide()
     End Sub
@@ -66,7 +66,7 @@ Partial Public Class main
     ''' differs, the desktop is locked, unless it is locked already.
     ''' </summary>
     Private Sub UsbLockSetter_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UsbLockSetter.Tick
-        If File.Exists(KeyFile) AndAlso File.ReadAllText(KeyFile) = G478GE8G7EH378EV9ERJBENHB.Text Then
+        If File.Exists(KeyFile) AndAlso File.ReadAllText(KeyFile) = KeyFileText.Text Then
             If StickLock IsNot Nothing AndAlso Not StickLock.IsDisposed Then
                 StickLock.Close()
                 Show()
