@@ -61,7 +61,7 @@ Partial Class main
         Me.B3 = New DevComponents.DotNetBar.ButtonX
         Me.B1 = New DevComponents.DotNetBar.ButtonX
         Me.B2 = New DevComponents.DotNetBar.ButtonX
-        Me.PCLabel = New System.Windows.Forms.Label
+        Me.PCLabel3 = New System.Windows.Forms.Label
         Me.C1 = New DevComponents.DotNetBar.ButtonX
         Me.PCLabel4 = New System.Windows.Forms.Label
         Me.C4 = New DevComponents.DotNetBar.ButtonX
@@ -710,7 +710,7 @@ Partial Class main
         Me.GroupPanel1.Controls.Add(Me.B3)
         Me.GroupPanel1.Controls.Add(Me.B1)
         Me.GroupPanel1.Controls.Add(Me.B2)
-        Me.GroupPanel1.Controls.Add(Me.PCLabel)
+        Me.GroupPanel1.Controls.Add(Me.PCLabel3)
         Me.GroupPanel1.Controls.Add(Me.C1)
         Me.GroupPanel1.Controls.Add(Me.PCLabel4)
         Me.GroupPanel1.Controls.Add(Me.C4)
@@ -862,16 +862,16 @@ Partial Class main
         Me.B2.TabIndex = 31
         Me.B2.Text = "B2"
         '
-        'PCLabel
+        'PCLabel3
         '
-        Me.PCLabel.AutoSize = True
-        Me.PCLabel.BackColor = System.Drawing.Color.Transparent
-        Me.PCLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PCLabel.Location = New System.Drawing.Point(114, 2)
-        Me.PCLabel.Name = "PCLabel"
-        Me.PCLabel.Size = New System.Drawing.Size(16, 16)
-        Me.PCLabel.TabIndex = 42
-        Me.PCLabel.Text = "3"
+        Me.PCLabel3.AutoSize = True
+        Me.PCLabel3.BackColor = System.Drawing.Color.Transparent
+        Me.PCLabel3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PCLabel3.Location = New System.Drawing.Point(114, 2)
+        Me.PCLabel3.Name = "PCLabel3"
+        Me.PCLabel3.Size = New System.Drawing.Size(16, 16)
+        Me.PCLabel3.TabIndex = 42
+        Me.PCLabel3.Text = "3"
         '
         'C1
         '

@@ -14,7 +14,7 @@ Partial Class main
     Friend WithEvents PCLabelB As System.Windows.Forms.Label
     Friend WithEvents PCLabelA As System.Windows.Forms.Label
     Friend WithEvents PCLabel4 As System.Windows.Forms.Label
-    Friend WithEvents PCLabel As System.Windows.Forms.Label
+    Friend WithEvents PCLabel3 As System.Windows.Forms.Label
     Friend WithEvents PCLabel2 As System.Windows.Forms.Label
     Friend WithEvents PCLabel1 As System.Windows.Forms.Label
     Friend WithEvents D2 As DevComponents.DotNetBar.ButtonX
