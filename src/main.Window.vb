@@ -28,10 +28,10 @@ Partial Public Class main
     ''' again.
     ''' </summary>
     Private Sub NotifyIcon_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon.MouseDoubleClick
-        If [Visible] = False Then
-            [Visible] = True
+        If Visible = False Then
+            Visible = True
         Else
-            [Visible] = False
+            Visible = False
         End If
     End Sub
 
